@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents AxWindowsMediaPlayer1 As AxWMPLib.AxWindowsMediaPlayer
+    Friend WithEvents MenuStrip1 As MenuStrip
+    Friend WithEvents TestToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OptionToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MédiaToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents QuitterToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OuvrirUnFichierToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents PictureBox3 As PictureBox
+    Friend WithEvents ParamètreToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents GunaMetroTrackBar1 As Guna.UI.WinForms.GunaMetroTrackBar
+    Friend WithEvents Timer1 As Timer
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents PictureBox4 As PictureBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents PictureBox5 As PictureBox
+    Friend WithEvents PictureBox6 As PictureBox
+    Friend WithEvents RadioToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RFMToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Timer2 As Timer
+    Friend WithEvents RMCToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ChérieToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NostalgieFranceToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NRJFranceToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RireChansonsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FranceInfoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FunRadioFranceToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RTLToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OuïFMToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents GunaMetroTrackBar2 As Guna.UI.WinForms.GunaMetroTrackBar
+    Friend WithEvents VolumeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PlayToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents StopToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Volume0A10ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Volume11A20ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A30ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A40ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A50ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A60ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A70ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A801ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A90ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A100ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As ToolStripMenuItem
+End Class
