@@ -9,12 +9,22 @@ Partial Public Class Form1
         Dim frmBrowser As New FolderBrowserDialog
 
         If frmBrowser.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            mp3s = Directory.GetFiles(frmBrowser.SelectedPath, "*.mp3")
+            ouvrirdossier(frmBrowser.SelectedPath)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Plays every .mp3 of a folder on player 2, for the folder menu and for a playlist (Form5).
+    ''' </summary>
+    Public Sub ouvrirdossier(dossier As String)
+            mp3s = Directory.GetFiles(dossier, "*.mp3")
             If mp3s.Length = 0 Then
                 MsgBox("il y a pas de musique dans ce dossier" & vbCrLf & "merci dans selectioner un autre", vbExclamation + vbOKOnly)
             Else
 
                 Dim fic As FileInfo
+                ListBox1.Items.Clear()
+                Form3.ListBox1.Items.Clear()
                 For Each file As String In mp3s
                     fic = New FileInfo(file)
                     ' Only the file name is listed, while mp3s keeps the full path. The shared
@@ -57,7 +67,6 @@ Partial Public Class Form1
                     AfficherLaListeDeMusiqueToolStripMenuItem.Visible = True
                 Next
             End If
-        End If
 
     End Sub
 
