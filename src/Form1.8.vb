@@ -132,7 +132,7 @@ Partial Public Class Form1
                 PictureBox6.Hide()
                 PictureBox5.Show()
                 PlayToolStripMenuItem.Text = "pausse"
-                PlayToolStripMenuItem.Image = My.Resources.rrr
+                PlayToolStripMenuItem.Image = My.Resources._500PX_BPJR_pause
             ElseIf TextBox1.Text = "Chérie" Then
                 Timer2.Start()
                 Label3.Text = "Chérie"

@@ -55,6 +55,29 @@ Public Class Rules
     End Sub
 
     <Test>
+    Public Sub TheOtherWindowsMoveByDragging()
+        Dim déplacés As New List(Of Boolean)
+        Dim glisser = Sub(f As Form)
+                          Dim avant = f.Location
+                          Ui.Raise(f, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                          Ui.Raise(f, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 12, 9, 0))
+                          Ui.Raise(f, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 12, 9, 0))
+                          déplacés.Add(f.Location = New Point(avant.X + 7, avant.Y + 4))
+                      End Sub
+        For Each f As Form In {F2, F5}
+            f.Show()
+            glisser(f)
+            f.Close()
+        Next
+        Ui.WhenOpen("Form4", Sub(f)
+                                 glisser(f)
+                                 f.Close()
+                             End Sub)
+        W.ParamètreToolStripMenuItem.PerformClick()
+        Assert.That(déplacés, [Is].EqualTo({True, True, True}))
+    End Sub
+
+    <Test>
     Public Sub Timer3ReappliesTheDarkThemeWhileARadioStopsTimer1()
         W.RFMToolStripMenuItem.PerformClick()
         Assert.That(W.Timer1.Enabled, [Is].False)
@@ -71,12 +94,14 @@ Public Class Rules
     <Test>
     Public Sub AStartReadsTheSettingsAndRegistersTheRunValueOnlyOnce()
         File.WriteAllLines(fichiersetting, {"1", "1"})
+        File.WriteAllText(théme, "2")
         File.Delete(fichierstartwin)
         If RunKey().GetValue("widgets") IsNot Nothing Then RunKey().DeleteValue("widgets")
         Dim premier As New Form1
         Dim second As Form1 = Nothing
         Try
             premier.Show()
+            Assert.That(Sombre(premier), "the theme is not applied at start")
             Assert.That(premier.TopMost And F2.TopMost And F3.TopMost)
             Assert.That(affciherlistplay, [Is].EqualTo(1))
             Assert.That(RunKey().GetValue("widgets"), [Is].EqualTo(Application.ExecutablePath))
