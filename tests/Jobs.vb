@@ -1,13 +1,8 @@
-Imports Microsoft.Win32
 Imports WMPLib
 
 ''' <summary>One short test for each job of the widget, driven through its menus and pictures.</summary>
 Public Class Jobs
     Inherits WidgetTest
-
-    Private Shared Function RunKey() As RegistryKey
-        Return Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
-    End Function
 
     Private Shared Function Child(exe As String, Optional args As String = "") As Process
         Return Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(Ui.Data, exe) & """ " & args) With {.UseShellExecute = False})
@@ -120,7 +115,7 @@ Public Class Jobs
         Assert.That(W.Label3.Text, [Is].EqualTo("RFM"))
         Assert.That(W.TextBox1.Text, [Is].EqualTo("RFM"))
         Assert.That(W.Timer2.Enabled And Not W.Timer1.Enabled)
-        Assert.That(Ui.PumpUntil(Function() W.Label1.Text = "00:01"), "Timer2 does not show the elapsed time")
+        Assert.That(Ui.PumpUntil(Function() W.Label1.Text <> "00:00" AndAlso W.Label1.Text = W.AxWindowsMediaPlayer1.Ctlcontrols.currentPositionString), "Timer2 does not show the elapsed time")
     End Sub
 
     <Test>

@@ -1,13 +1,8 @@
-Imports Microsoft.Win32
 Imports WMPLib
 
 ''' <summary>The rules, branches and error paths that the jobs rest on.</summary>
 Public Class Rules
     Inherits WidgetTest
-
-    Private Shared Function RunKey() As RegistryKey
-        Return Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
-    End Function
 
     Private Shared Function Sombre(f As Control) As Boolean
         Return f.BackColor = Color.FromArgb(64, 64, 64)

@@ -42,6 +42,11 @@ Public MustInherit Class WidgetTest
         Assert.That(Ui.Errors, [Is].Empty, "exceptions raised inside the widget's handlers")
     End Sub
 
+    ''' <summary>The HKCU Run key, where the widget registers itself to start with Windows.</summary>
+    Protected Shared Function RunKey() As Microsoft.Win32.RegistryKey
+        Return Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
+    End Function
+
     Protected Function Musique(nom As String) As String
         Return Path.Combine(Ui.Data, "musique", nom)
     End Function
