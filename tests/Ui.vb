@@ -27,6 +27,8 @@ Public Class Ui
     Public Sub Start()
         AddHandler Application.ThreadException, Sub(s, e) Errors.Add(e.Exception)
         Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), ".mono/registry/CurrentUser/software/microsoft/windows/currentversion/run"))
+        ' Mono's file dialog opens on the desktop folder, and warns in a message box when it is missing.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
         Shipped()
         Widget.Show()
         Pump(200)
