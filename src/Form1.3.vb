@@ -642,11 +642,11 @@ Partial Public Class Form1
                 ' previous track's Maximum. The extra 1 keeps the last position of the track
                 ' within range. For example, a duration of 215.4 seconds gives 216.4, which
                 ' becomes 216 when it is converted to the bar's whole-number range. A media item
-                ' whose duration is still 0 gives a Maximum of 1.
+                ' whose duration is still 0, such as a radio stream, gives a Maximum of 1.
                 Me.GunaMetroTrackBar1.Maximum = Me.AxWindowsMediaPlayer1.currentMedia.duration + 1
                 ' currentPosition is in seconds as a Double and is converted the same way, so the
-                ' bar moves in whole-second steps.
-                Me.GunaMetroTrackBar1.Value = Me.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
+                ' bar moves in whole-second steps. It is held at Maximum, which a stream passes.
+                Me.GunaMetroTrackBar1.Value = Math.Min(Me.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition, Me.GunaMetroTrackBar1.Maximum)
 
                 ' durationString and currentPositionString are the player's own formatted texts,
                 ' so the labels show whatever format Windows Media Player produces.
@@ -671,7 +671,7 @@ Partial Public Class Form1
                 ' Maximum comes before Value for the same reason as with the first player: the
                 ' position must fit the new track's range.
                 Me.GunaMetroTrackBar1.Maximum = Me.AxWindowsMediaPlayer2.currentMedia.duration + 1
-                Me.GunaMetroTrackBar1.Value = Me.AxWindowsMediaPlayer2.Ctlcontrols.currentPosition
+                Me.GunaMetroTrackBar1.Value = Math.Min(Me.AxWindowsMediaPlayer2.Ctlcontrols.currentPosition, Me.GunaMetroTrackBar1.Maximum)
 
                 ' Label2 and Label1 are shared with the first player, so whichever player lecteur
                 ' selects overwrites them on each tick.

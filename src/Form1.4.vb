@@ -426,6 +426,7 @@ Partial Public Class Form1
                 ' named after Application.ProductName.
                 keypath.SetValue(Application.ProductName, Application.ExecutablePath(), Microsoft.Win32.RegistryValueKind.String)
             End If
+            keypath.Close()
 
         End If
         ' The playlist flag is the second line of the settings file. It overrides the 0 set in the

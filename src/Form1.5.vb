@@ -138,9 +138,8 @@ Partial Public Class Form1
         Try
 
 
-            ' If the ping returns False, the handler does nothing and shows no message. Only an
-            ' exception, such as the one raised when no network is available, reaches the message
-            ' box.
+            ' If the ping returns False, or raises an exception, such as when no network is
+            ' available, the handler shows the same message and plays nothing.
             If My.Computer.Network.Ping("www.google.com") Then
                 ' Set before anything else so the timer, seek bar and pause code address player 1
                 ' from here on.
@@ -172,6 +171,8 @@ Partial Public Class Form1
                 ' TextBox1 carries the same station name as Label3.
                 TextBox1.Text = "RFM"
 
+            Else
+                MsgBox("vous étre pas connecter a internet", vbInformation)
             End If
         Catch ex As Exception
             MsgBox("vous étre pas connecter a internet", vbInformation)
@@ -219,6 +220,8 @@ Partial Public Class Form1
                 PictureBox5.Show()
                 TextBox1.Text = "RMC"
 
+            Else
+                MsgBox("vous étre pas connecter a internet", vbInformation)
             End If
         Catch ex As Exception
             MsgBox("vous étre pas connecter a internet", vbInformation)
@@ -255,6 +258,8 @@ Partial Public Class Form1
                 PictureBox5.Show()
                 TextBox1.Text = "Chérie"
 
+            Else
+                MsgBox("vous étre pas connecter a internet", vbInformation)
             End If
         Catch ex As Exception
             MsgBox("vous étre pas connecter a internet", vbInformation)
@@ -289,6 +294,8 @@ Partial Public Class Form1
                 PictureBox5.Show()
                 TextBox1.Text = "Nostalgie France"
 
+            Else
+                MsgBox("vous étre pas connecter a internet", vbInformation)
             End If
         Catch ex As Exception
             MsgBox("vous étre pas connecter a internet", vbInformation)
@@ -326,6 +333,8 @@ Partial Public Class Form1
                 PictureBox5.Show()
                 TextBox1.Text = "NRJ France"
 
+            Else
+                MsgBox("vous étre pas connecter a internet", vbInformation)
             End If
         Catch ex As Exception
             MsgBox("vous étre pas connecter a internet", vbInformation)
@@ -361,6 +370,8 @@ Partial Public Class Form1
                 PictureBox5.Show()
                 TextBox1.Text = "Rire & Chansons"
 
+            Else
+                MsgBox("vous étre pas connecter a internet", vbInformation)
             End If
         Catch ex As Exception
             MsgBox("vous étre pas connecter a internet", vbInformation)
@@ -396,6 +407,8 @@ Partial Public Class Form1
                 PictureBox5.Show()
                 TextBox1.Text = "France Info"
 
+            Else
+                MsgBox("vous étre pas connecter a internet", vbInformation)
             End If
         Catch ex As Exception
             MsgBox("vous étre pas connecter a internet", vbInformation)
@@ -431,6 +444,8 @@ Partial Public Class Form1
                 PictureBox5.Show()
                 TextBox1.Text = "Fun Radio France"
 
+            Else
+                MsgBox("vous étre pas connecter a internet", vbInformation)
             End If
         Catch ex As Exception
             MsgBox("vous étre pas connecter a internet", vbInformation)
@@ -467,6 +482,8 @@ Partial Public Class Form1
                 PictureBox6.Hide()
                 PictureBox5.Show()
                 TextBox1.Text = "RTL"
+            Else
+                MsgBox("vous étre pas connecter a internet", vbInformation)
             End If
         Catch ex As Exception
             MsgBox("vous étre pas connecter a internet", vbInformation)
@@ -503,6 +520,8 @@ Partial Public Class Form1
                 PictureBox5.Show()
                 TextBox1.Text = "Ouï FM"
 
+            Else
+                MsgBox("vous étre pas connecter a internet", vbInformation)
             End If
         Catch ex As Exception
             MsgBox("vous étre pas connecter a internet", vbInformation)

@@ -364,12 +364,14 @@ Partial Public Class Form1
     Private Sub RadioPersonaliserToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RadioPersonaliserToolStripMenuItem.Click
         Try
             ' If the host name cannot be resolved or the network is down, Ping throws, and the
-            ' Catch shows the offline message. If Ping returns False instead, nothing is shown and
-            ' the window does not open.
+            ' Catch shows the offline message. If Ping returns False instead, the same message is
+            ' shown and the window does not open.
             Dim pico = My.Computer.Network.Ping("www.google.com")
             If pico = True Then
                 ' ShowDialog is modal, so this handler does not return until Form2 is closed.
                 Form2.ShowDialog()
+            Else
+                MsgBox("vous étre pas connecter a internet", MsgBoxStyle.Information)
             End If
         Catch ex As Exception
             MsgBox("vous étre pas connecter a internet", MsgBoxStyle.Information)
@@ -445,9 +447,9 @@ Partial Public Class Form1
             ' Only the first entry of the dropped list is checked, so a drop of several files is
             ' accepted or refused on the first one alone.
             Dim files As String = e.Data.GetData(DataFormats.FileDrop)(0)
-            ' EndsWith is case-sensitive here, so a file named "SONG.MP3" is refused. If the data
+            ' EndsWith ignores case here, so a file named "SONG.MP3" is accepted too. If the data
             ' is not a file drop, Effect is left at its incoming value.
-            If files.EndsWith(".mp3") Then
+            If files.EndsWith(".mp3", StringComparison.OrdinalIgnoreCase) Then
                 e.Effect = DragDropEffects.All
             Else
                 e.Effect = DragDropEffects.None

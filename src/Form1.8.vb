@@ -234,7 +234,7 @@ Partial Public Class Form1
                 PictureBox5.Show()
                 PlayToolStripMenuItem.Text = "pausse"
                 PlayToolStripMenuItem.Image = My.Resources._500PX_BPJR_pause
-            ElseIf TextBox1.Text.EndsWith(".mp3") Then
+            ElseIf TextBox1.Text.EndsWith(".mp3", StringComparison.OrdinalIgnoreCase) Then
                 PictureBox3.Image = My.Resources.cropped_note_radomisol_musique
                 StopToolStripMenuItem.Visible = True
                 AxWindowsMediaPlayer1.Ctlcontrols.play()
@@ -247,7 +247,7 @@ Partial Public Class Form1
         ElseIf AxWindowsMediaPlayer1.playState = WMPPlayState.wmppsMediaEnded Then
             ' After the media ends, only a local mp3 is restarted. Station text falls through and
             ' nothing plays.
-            If TextBox1.Text.EndsWith(".mp3") Then
+            If TextBox1.Text.EndsWith(".mp3", StringComparison.OrdinalIgnoreCase) Then
                 AxWindowsMediaPlayer1.Ctlcontrols.play()
                 PictureBox3.Image = My.Resources.cropped_note_radomisol_musique
                 StopToolStripMenuItem.Visible = True

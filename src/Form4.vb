@@ -169,6 +169,7 @@ Public Class Form4
             If objCurAppKey = 0 Then
                 objAppKey.SetValue(Application.ProductName, Application.ExecutablePath, RegistryValueKind.String)
             End If
+            objAppKey.Close()
             ' This file follows the registry choice and is read back by Load.
             Dim writer1 As New StreamWriter(fichierstartwin)
             writer1.WriteLine(1)
@@ -191,6 +192,7 @@ Public Class Form4
             If objCurAppKey = 1 Then
                 objAppKey.DeleteValue(Application.ProductName)
             End If
+            objAppKey.Close()
             Dim writer1 As New StreamWriter(fichierstartwin)
             writer1.WriteLine(0)
             writer1.Close()

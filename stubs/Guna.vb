@@ -28,7 +28,7 @@ Namespace Guna.UI.WinForms
             End Get
             Set(v As Integer)
                 _maximum = Math.Max(v, 0)
-                Value = _value
+                _value = Math.Min(_value, _maximum)
                 Invalidate()
             End Set
         End Property
@@ -38,7 +38,9 @@ Namespace Guna.UI.WinForms
                 Return _value
             End Get
             Set(v As Integer)
-                _value = Math.Min(Math.Max(v, 0), _maximum)
+                ' Like a track bar, a value outside 0 to Maximum is refused.
+                If v < 0 OrElse v > _maximum Then Throw New ArgumentOutOfRangeException(NameOf(Value), v, "Value must lie between 0 and Maximum.")
+                _value = v
                 Invalidate()
             End Set
         End Property
@@ -85,7 +87,7 @@ Namespace Guna.UI.WinForms
         End Sub
 
         Private Sub MoveTo(x As Integer)
-            Value = CInt(Math.Round((x - 4) * _maximum / Math.Max(Width - 8, 1)))
+            Value = Math.Min(Math.Max(CInt(Math.Round((x - 4) * _maximum / Math.Max(Width - 8, 1))), 0), _maximum)
             RaiseEvent Scroll(Me, New ScrollEventArgs(ScrollEventType.ThumbTrack, _value))
         End Sub
     End Class

@@ -48,6 +48,15 @@ Public Class Jobs
         Assert.That(W.ListBox1.SelectedIndex, [Is].EqualTo(1))
         Assert.That(Ui.PumpUntil(Function() W.AxWindowsMediaPlayer2.URL = W.mp3s(0)), "the list did not wrap")
         Assert.That(W.AxWindowsMediaPlayer2.playState, [Is].EqualTo(WMPPlayState.wmppsPlaying))
+        ' A second folder replaces the first in both lists, so its end wraps within it.
+        Dim seule = Ui.Mp3(Path.Combine(Musique("solo"), "c.mp3"), 1)
+        Ui.AnswerDialog(Musique("solo"))
+        W.OuvrirUnDosierToolStripMenuItem.PerformClick()
+        Assert.That(W.ListBox1.Items, [Is].EqualTo({"c.mp3"}))
+        Assert.That(F3.ListBox1.Items, [Is].EqualTo({"c.mp3"}))
+        Ui.Pump(1500)
+        Assert.That(W.AxWindowsMediaPlayer2.playState, [Is].EqualTo(WMPPlayState.wmppsPlaying), "the one track did not start again")
+        Assert.That(W.AxWindowsMediaPlayer2.URL.Replace("\", "/"), [Is].EqualTo(seule))
     End Sub
 
     <Test>
@@ -116,6 +125,10 @@ Public Class Jobs
         Assert.That(W.TextBox1.Text, [Is].EqualTo("RFM"))
         Assert.That(W.Timer2.Enabled And Not W.Timer1.Enabled)
         Assert.That(Ui.PumpUntil(Function() W.Label1.Text <> "00:00" AndAlso W.Label1.Text = W.AxWindowsMediaPlayer1.Ctlcontrols.currentPositionString), "Timer2 does not show the elapsed time")
+        ' A stream has no duration: Timer1's refresh, which play2 leaves running, keeps the seek bar in range.
+        Ui.PumpUntil(Function() W.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition > 2)
+        Ui.Raise(W.Timer1, "OnTick", EventArgs.Empty)
+        Assert.That(W.GunaMetroTrackBar1.Value, [Is].EqualTo(W.GunaMetroTrackBar1.Maximum))
     End Sub
 
     <Test>
