@@ -313,8 +313,7 @@ Partial Public Class Form1
             ' paramètre is prepended as-is, so it must already end with a path separator. Only the
             ' first line of the file is used as the program to start.
             Dim text As String() = System.IO.File.ReadAllLines(paramètre & "lecteur média.txt")
-            Dim stringText As String = text(0).ToString
-            Process.Start(stringText)
+            Process.Start(text(0))
         Catch ex As Exception
             Try
                 Process.Start(Application.StartupPath & "\lecteur média.exe")

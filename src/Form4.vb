@@ -155,16 +155,15 @@ Public Class Form4
         ' an existing entry keeps its old path.
         If startwin = 1 Then
             Dim rkey As Microsoft.Win32.RegistryKey
-            Dim iIsOk As Integer = 0
             Dim objAppKey As Microsoft.Win32.RegistryKey
             Dim objCurAppKey As Object
             rkey = Microsoft.Win32.Registry.CurrentUser
             objAppKey = rkey.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
             objCurAppKey = Nothing
             If objAppKey.GetValue(Application.ProductName) Is Nothing Then
-                objCurAppKey = CInt(0)
+                objCurAppKey = 0
             Else
-                objCurAppKey = CInt(1)
+                objCurAppKey = 1
             End If
             If objCurAppKey = 0 Then
                 objAppKey.SetValue(Application.ProductName, Application.ExecutablePath, RegistryValueKind.String)
@@ -176,16 +175,15 @@ Public Class Form4
             writer1.Close()
         Else
             Dim rkey As Microsoft.Win32.RegistryKey
-            Dim iIsOk As Integer = 0
             Dim objAppKey As Microsoft.Win32.RegistryKey
             Dim objCurAppKey As Object
             rkey = Microsoft.Win32.Registry.CurrentUser
             objAppKey = rkey.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
             objCurAppKey = Nothing
             If objAppKey.GetValue(Application.ProductName) Is Nothing Then
-                objCurAppKey = CInt(0)
+                objCurAppKey = 0
             Else
-                objCurAppKey = CInt(1)
+                objCurAppKey = 1
             End If
             ' The value is only deleted when it exists, because DeleteValue throws on a missing
             ' name.
