@@ -17,10 +17,11 @@ Partial Public Class Form1
     ''' Plays every .mp3 of a folder on player 2, for the folder menu and for a playlist (Form5).
     ''' </summary>
     Public Sub ouvrirdossier(dossier As String)
-            mp3s = Directory.GetFiles(dossier, "*.mp3")
-            If mp3s.Length = 0 Then
+            Dim fichiers As String() = Directory.GetFiles(dossier, "*.mp3")
+            If fichiers.Length = 0 Then
                 MsgBox("il y a pas de musique dans ce dossier" & vbCrLf & "merci dans selectioner un autre", vbExclamation + vbOKOnly)
             Else
+                mp3s = fichiers
 
                 Dim fic As FileInfo
                 ListBox1.Items.Clear()

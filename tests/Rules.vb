@@ -168,6 +168,7 @@ Public Class Rules
 
     <Test>
     Public Sub AFolderOrPlaylistWithoutMp3GivesTheMessage()
+        Dim pistes = OuvrirDossier()
         Directory.CreateDirectory(Musique("vide"))
         Directory.CreateDirectory(Path.Combine(Ui.Data, "playlist", "vide"))
         Ui.AnswerDialog(Musique("vide"))
@@ -180,7 +181,10 @@ Public Class Rules
         W.OuvrirUnePlaylistToolStripMenuItem.PerformClick()
         Assert.That(Ui.Messages.Count, [Is].EqualTo(2))
         Assert.That(Ui.Messages, [Has].All.StartsWith("il y a pas de musique dans ce dossier"))
-        Assert.That(W.AxWindowsMediaPlayer2.playState, [Is].Not.EqualTo(WMPPlayState.wmppsPlaying))
+        ' The folder that plays stays, so the next picture takes its next track.
+        Dim suivante = pistes((W.index + 1) Mod pistes.Length)
+        Ui.Click(W.PictureBox2)
+        Assert.That(W.AxWindowsMediaPlayer2.URL.Replace("\", "/"), [Is].EqualTo(suivante))
     End Sub
 
     <Test>
